@@ -62,6 +62,14 @@ Public Class Form1Tests
     ' old code (six times 65) can never pass for it.
     Private Const 新码 As String = "808284864865"
 
+    ''' <summary>修改模式 up to the last step: the old code, then 新码 on the first grid and on the rearranged one.</summary>
+    Private Sub 修改到最后一步(ByVal 旧码 As String)
+        窗体.Button9.PerformClick()
+        输入(按列(旧码), 窗体.Button10)
+        输入(按列(新码), 窗体.Button11)
+        输入(按列(新码), 窗体.Button12)
+    End Sub
+
     <Fact>
     Public Sub 启动后显示新画面()
         Dim 程序 = Diagnostics.Process.Start("mono", """" & GetType(Form1).Assembly.Location & """")
@@ -113,10 +121,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub 修改密码后新密码生效旧密码失效()
         Dim 旧码 = 窗体.TextBox2.Text
-        窗体.Button9.PerformClick()
-        输入(按列(旧码), 窗体.Button10)
-        输入(按列(新码), 窗体.Button11)
-        输入(按列(新码), 窗体.Button12)
+        修改到最后一步(旧码)
         输入(按列(新码), 窗体.Button7)
         Assert.Equal(新码, 窗体.TextBox2.Text)
         Assert.Equal("新密码生效！谢谢合作！", 所见.Last())
@@ -141,10 +146,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub 第三遍新密码不符时密码不变()
         Dim 旧码 = 窗体.TextBox2.Text
-        窗体.Button9.PerformClick()
-        输入(按列(旧码), 窗体.Button10)
-        输入(按列(新码), 窗体.Button11)
-        输入(按列(新码), 窗体.Button12)
+        修改到最后一步(旧码)
         输入(错一位(按列(新码)), 窗体.Button7)
         Assert.Equal("密码无效!请重新输入", 所见.Last())
         Assert.Equal(旧码, 窗体.TextBox2.Text)
