@@ -33,10 +33,10 @@ Public Class Form1
         Button14.Text = "输入模式"
         mm原画面()
 
-        ' The literal is a Long converted to its decimal text. The checks read TextBox2 as six
-        ' two-digit codes at positions 1, 3, 5, 7, 9 and 11, so the stored code must stay 12
+        ' The stored code comes from the setting 初始密码 in part.exe.config. The checks read
+        ' TextBox2 as six two-digit codes at positions 1, 3, 5, 7, 9 and 11, so it must be 12
         ' digits long.
-        TextBox2.Text = 656565656565
+        TextBox2.Text = My.Settings.初始密码
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

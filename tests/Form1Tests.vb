@@ -17,6 +17,7 @@ Public Class Form1Tests
     Public Sub New()
         AddHandler 计时器.Tick, AddressOf 关闭弹出窗口
         计时器.Start()
+        字母密码.My.MySettings.Default("初始密码") = "666666666666"      '代替 part.exe.config 中的初始密码
         窗体.Show()
     End Sub
 
@@ -59,7 +60,7 @@ Public Class Form1Tests
     End Function
 
     ' Four of these codes lie in 80 to 90, and no column holds more than three of those, so the
-    ' old code (six times 65) can never pass for it.
+    ' old code (six times 66) can never pass for it.
     Private Const 新码 As String = "808284864865"
 
     ''' <summary>修改模式 up to the last step: the old code, then 新码 on the first grid and on the rearranged one.</summary>
@@ -87,6 +88,7 @@ Public Class Form1Tests
         Dim 数字格 = Enumerable.Range(1, 36).Where(Function(k) Char.IsDigit(格(k - 1)))
         Assert.Equal({1, 6, 8, 11, 15, 22, 26, 29, 31, 36}, 数字格)
         Assert.Equal("输入模式", 窗体.Button14.Text)
+        Assert.Equal("666666666666", 窗体.TextBox2.Text)
     End Sub
 
     <Fact>
