@@ -88,7 +88,7 @@ Public Class Form1
         Dim SerialNumber1 As String
 
         SerialNumber1 = TextBox1.Text                '数列的序列号赋值给序列号
-        If Val(Mid(SerialNumber1, 1, 1)) > 6 Or Val(Mid(SerialNumber1, 1, 1)) < 1 Or Val(Mid(SerialNumber1, 2, 1)) > 6 Or Val(Mid(SerialNumber1, 2, 1)) < 1 Or Val(Mid(SerialNumber1, 3, 1)) > 6 or Val(Mid(SerialNumber1, 3, 1)) < 1 or Val(Mid(SerialNumber1, 4, 1)) > 6 or Val(Mid(SerialNumber1, 4, 1)) < 1 Or Val(Mid(SerialNumber1, 5, 1)) > 6 or Val(Mid(SerialNumber1, 5, 1)) < 1 Or Val(Mid(SerialNumber1, 6, 1)) > 6 Or Val(Mid(SerialNumber1, 6, 1)) < 1 Then
+        If Val(Mid(SerialNumber1, 1, 1)) > 6 Or Val(Mid(SerialNumber1, 1, 1)) < 1 Or Val(Mid(SerialNumber1, 2, 1)) > 6 Or Val(Mid(SerialNumber1, 2, 1)) < 1 Or Val(Mid(SerialNumber1, 3, 1)) > 6 Or Val(Mid(SerialNumber1, 3, 1)) < 1 Or Val(Mid(SerialNumber1, 4, 1)) > 6 Or Val(Mid(SerialNumber1, 4, 1)) < 1 Or Val(Mid(SerialNumber1, 5, 1)) > 6 Or Val(Mid(SerialNumber1, 5, 1)) < 1 Or Val(Mid(SerialNumber1, 6, 1)) > 6 Or Val(Mid(SerialNumber1, 6, 1)) < 1 Then
             MsgBox("非法字符或位数不足！请重新输入！")
             mm原画面()
         Else
@@ -140,7 +140,7 @@ Public Class Form1
         Dim str As String                               '设定密码字符串
 
         str = TextBox1.Text                    '将输入的密码赋值给字符串
-        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 or Val(Mid(str, 3, 1)) < 1 or Val(Mid(str, 4, 1)) > 6 or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then
+        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 Or Val(Mid(str, 3, 1)) < 1 Or Val(Mid(str, 4, 1)) > 6 Or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 Or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then
             MsgBox("非法字符或位数不足！请重新输入！")
             mm原画面()
         Else
@@ -156,7 +156,7 @@ Public Class Form1
         Dim str As String                               '设定密码字符串
 
         str = TextBox1.Text                    '将输入的密码赋值给字符串
-        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 Or Val(Mid(str, 3, 1)) < 1 Or Val(Mid(str, 4, 1)) > 6 or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then
+        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 Or Val(Mid(str, 3, 1)) < 1 Or Val(Mid(str, 4, 1)) > 6 Or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 Or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then
             MsgBox("非法字符或位数不足！请重新输入！")
             mm原画面()
         Else
@@ -181,7 +181,7 @@ Public Class Form1
         Dim str As String                '设定密码字符串
 
         str = TextBox1.Text     '将输入的密码赋值给字符串
-        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 or Val(Mid(str, 3, 1)) < 1 or Val(Mid(str, 4, 1)) > 6 or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 Or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then   '编码范围1-6
+        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 Or Val(Mid(str, 3, 1)) < 1 Or Val(Mid(str, 4, 1)) > 6 Or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 Or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then   '编码范围1-6
             MsgBox("非法字符或位数不足！请重新输入！")
         Else
             ' Must run before the comparison, which pairs 庚..财 with 甲..己 from the first entry.
@@ -206,7 +206,7 @@ Public Class Form1
         ' Mid past the end of the text gives an empty string, and Val of that or of a non-digit is
         ' 0. So fewer than six characters, or any non-digit, fails; characters after the sixth are
         ' not checked.
-        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 or Val(Mid(str, 3, 1)) < 1 or Val(Mid(str, 4, 1)) > 6 or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then  '非6、5、4、3、2、1以外的数字
+        If Val(Mid(str, 1, 1)) > 6 Or Val(Mid(str, 1, 1)) < 1 Or Val(Mid(str, 2, 1)) > 6 Or Val(Mid(str, 2, 1)) < 1 Or Val(Mid(str, 3, 1)) > 6 Or Val(Mid(str, 3, 1)) < 1 Or Val(Mid(str, 4, 1)) > 6 Or Val(Mid(str, 4, 1)) < 1 Or Val(Mid(str, 5, 1)) > 6 Or Val(Mid(str, 5, 1)) < 1 Or Val(Mid(str, 6, 1)) > 6 Or Val(Mid(str, 6, 1)) < 1 Then  '非6、5、4、3、2、1以外的数字
             MsgBox("非法字符或位数不足！请重新输入！")
             mm原画面()
         Else
